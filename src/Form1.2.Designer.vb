@@ -1,0 +1,81 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabIgnParameters As System.Windows.Forms.TabPage
+
+
+    Friend WithEvents GroupBox_IgnMap2 As GroupBox
+    Friend WithEvents NrIgnPoints2 As NumericUpDown
+    Friend WithEvents Label27 As Label
+    Friend WithEvents IgnRpmPoint6Map2 As NumericUpDown
+    Friend WithEvents Label28 As Label
+    Friend WithEvents IgnRpmPoint1Map2 As NumericUpDown
+    Friend WithEvents IgnRpmPoint2Map2 As NumericUpDown
+    Friend WithEvents IgnRpmPoint3Map2 As NumericUpDown
+    Friend WithEvents IgnRpmPoint4Map2 As NumericUpDown
+    Friend WithEvents IgnRpmPoint5Map2 As NumericUpDown
+    Friend WithEvents Label30 As Label
+    Friend WithEvents IgnRpmPoint7Map2 As NumericUpDown
+    Friend WithEvents Label31 As Label
+    Friend WithEvents IgnRpmPoint8Map2 As NumericUpDown
+    Friend WithEvents Label32 As Label
+    Friend WithEvents IgnRpmPoint9Map2 As NumericUpDown
+    Friend WithEvents Label33 As Label
+    Friend WithEvents IgnRpmPoint10Map2 As NumericUpDown
+    Friend WithEvents Label34 As Label
+    Friend WithEvents Label35 As Label
+    Friend WithEvents Label36 As Label
+    Friend WithEvents Label37 As Label
+    Friend WithEvents Label38 As Label
+    Friend WithEvents Label39 As Label
+    Friend WithEvents GroupBox_IgnMap1 As GroupBox
+    Friend WithEvents IgnAnglePoint10Map1 As NumericUpDown
+    Friend WithEvents NrIgnPoints1 As NumericUpDown
+    Friend WithEvents IgnAnglePoint9Map1 As NumericUpDown
+    Friend WithEvents Label13 As Label
+    Friend WithEvents IgnAnglePoint8Map1 As NumericUpDown
+    Friend WithEvents IgnRpmPoint6Map1 As NumericUpDown
+    Friend WithEvents IgnAnglePoint7Map1 As NumericUpDown
+    Friend WithEvents Label26 As Label
+    Friend WithEvents IgnAnglePoint6Map1 As NumericUpDown
+    Friend WithEvents Label25 As Label
+    Friend WithEvents IgnAnglePoint5Map1 As NumericUpDown
+    Friend WithEvents IgnRpmPoint1Map1 As NumericUpDown
+    Friend WithEvents IgnAnglePoint4Map1 As NumericUpDown
+    Friend WithEvents IgnRpmPoint2Map1 As NumericUpDown
+    Friend WithEvents IgnAnglePoint3Map1 As NumericUpDown
+    Friend WithEvents IgnRpmPoint3Map1 As NumericUpDown
+    Friend WithEvents IgnAnglePoint2Map1 As NumericUpDown
+    Friend WithEvents IgnRpmPoint4Map1 As NumericUpDown
+    Friend WithEvents IgnAnglePoint1Map1 As NumericUpDown
+    Friend WithEvents IgnRpmPoint5Map1 As NumericUpDown
+    Friend WithEvents Label15 As Label
+    Friend WithEvents IgnRpmPoint7Map1 As NumericUpDown
+    Friend WithEvents Label16 As Label
+    Friend WithEvents IgnRpmPoint8Map1 As NumericUpDown
+    Friend WithEvents Label17 As Label
+    Friend WithEvents IgnRpmPoint9Map1 As NumericUpDown
+    Friend WithEvents Label18 As Label
+    Friend WithEvents IgnRpmPoint10Map1 As NumericUpDown
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label24 As Label
+    Friend WithEvents Label20 As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label21 As Label
+    Friend WithEvents Label22 As Label
+    Friend WithEvents TextBoxFTconnect As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxAVRconnect As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBoxSoftwareVer As System.Windows.Forms.Label
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+
+End Class
