@@ -149,16 +149,25 @@ Public Class JobTests
         Assert.True(Main.Enabled And Main.Timer1.Enabled)
     End Sub
 
+    Private Function Angles() As IEnumerable(Of NumericUpDown)
+        Return Main.GroupBox_IgnMap1.Controls.OfType(Of NumericUpDown).Concat(Main.GroupBox_IgnMap2.Controls.OfType(Of NumericUpDown)).Where(Function(box) box.Name.StartsWith("IgnAnglePoint"))
+    End Function
+
+    ''' <summary>
+    ''' One click a map on each window: under Mono a NumericUpDown takes only every second value
+    ''' given through its Text.
+    ''' </summary>
     <Fact>
     Public Sub MapButtons_ShiftAllSixteenAngles()
         Start(Settings())
         Main.ButtonPlusIgn1.PerformClick()
+        Main.ButtonPlusIgn2.PerformClick()
+        Assert.Equal(Enumerable.Repeat(18.1D, 32), Angles().Select(Function(box) box.Value))
+        Main.Close()
+        Start(Settings())
+        Main.ButtonMinusIgn1.PerformClick()
         Main.ButtonMinusIgn2.PerformClick()
-        For Each control As Control In Main.GroupBox_IgnMap1.Controls.Cast(Of Control).Concat(Main.GroupBox_IgnMap2.Controls.Cast(Of Control))
-            If control.Name.StartsWith("IgnAnglePoint") Then
-                Assert.Equal(If(control.Name.EndsWith("Map1"), 18.1D, 17.9D), CType(control, NumericUpDown).Value)
-            End If
-        Next
+        Assert.Equal(Enumerable.Repeat(17.9D, 32), Angles().Select(Function(box) box.Value))
     End Sub
 
     <Fact>
