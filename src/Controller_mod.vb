@@ -185,9 +185,9 @@ Module Controller_mod
         StringOut += ("12: " + val1 + " <advance>" + vbNewLine)
 
         'powerjet on/off rpm
-        val1 = ConvertStrToSignedDec(StringIn.Substring(314, 2)) * 100
-        val2 = ConvertStrToSignedDec(StringIn.Substring(316, 2)) * 100
-        ' Power jet on and off rpm are read as signed bytes in hundreds of rpm.
+        val1 = ConvertStrToDec(StringIn.Substring(314, 2)) * 100
+        val2 = ConvertStrToDec(StringIn.Substring(316, 2)) * 100
+        ' Power jet on and off rpm are read as unsigned bytes in hundreds of rpm.
         StringOut += ("13: " + val1 + " " + val2 + " <power jet>" + vbNewLine)
 
         Return StringOut

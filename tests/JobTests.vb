@@ -46,7 +46,9 @@ Public Class JobTests
 
     <Fact>
     Public Sub Read_FillsEveryField()
-        Start(Settings())
+        Dim memory As List(Of String) = Settings()
+        memory(167) = "be"
+        Start(memory)
         Main.ButtonRead.PerformClick()
         Assert.Equal("ok", Main.LabelRead.Text)
         Assert.Equal(12.5D, Main.StaticAngle.Value)
@@ -56,7 +58,7 @@ Public Class JobTests
         Assert.Equal(17000D, Main.IgnRpmPoint16Map2.Value)
         Assert.Equal(9000D, Main.ShiftLight.Value)
         Assert.Equal(-2.5D, Main.Advance.Value)
-        Assert.Equal(10000D, Main.PowerJetOffRpm.Value)
+        Assert.Equal(19000D, Main.PowerJetOffRpm.Value)
     End Sub
 
     <Fact>
