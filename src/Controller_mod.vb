@@ -581,6 +581,7 @@ Module Controller_mod
     ''' ConvertAvrEepDataToString, and replaces whatever it held before.
     ''' </summary>
     Public Sub CollectData()
+        TakeShownValues(Form1)
         Dim value1 As String
         Dim value2 As String
         Dim value3 As String
@@ -735,6 +736,22 @@ Module Controller_mod
         value2 = Form1.PowerJetOffRpm.Value
         avrDataString += ("13: " + value1 + " " + value2 + " <power jet>" + vbNewLine)
 
+    End Sub
+
+
+    ''' <summary>
+    ''' Sets the Value of each NumericUpDown under parent, its child controls too, to the number
+    ''' that its box shows, within its Minimum and Maximum; a text that doesn't parse is left alone.
+    ''' Under Mono a NumericUpDown's Text setter doesn't clear ChangingText, so after a Text
+    ''' assignment the box can show a number that its Value doesn't hold.
+    ''' </summary>
+    Public Sub TakeShownValues(ByVal parent As Control)
+        Dim value As Decimal
+        For Each child As Control In parent.Controls
+            Dim box As NumericUpDown = TryCast(child, NumericUpDown)
+            If box IsNot Nothing AndAlso Decimal.TryParse(box.Text, value) Then box.Value = Math.Min(Math.Max(value, box.Minimum), box.Maximum)
+            TakeShownValues(child)
+        Next
     End Sub
 
 

@@ -6,6 +6,7 @@ Partial Public Class Form1
     ''' a point is added to the map, it needs its own line here, or the button will skip it.
     ''' </summary>
     Private Sub ButtonMinusIgn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMinusIgn2.Click
+        TakeShownValues(GroupBox_IgnMap2)
         ' The value is converted from Decimal to Double and assigned through Text, not Value. The
         ' control therefore receives a string to parse, not a number.
         IgnAnglePoint1Map2.Text = Convert.ToDouble(IgnAnglePoint1Map2.Value) - 0.1
@@ -27,6 +28,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonMinusIgn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonMinusIgn1.Click
+        TakeShownValues(GroupBox_IgnMap1)
         IgnAnglePoint1Map1.Text = Convert.ToDouble(IgnAnglePoint1Map1.Value) - 0.1
         IgnAnglePoint2Map1.Text = Convert.ToDouble(IgnAnglePoint2Map1.Value) - 0.1
         IgnAnglePoint3Map1.Text = Convert.ToDouble(IgnAnglePoint3Map1.Value) - 0.1
@@ -46,6 +48,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonPlusIgn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPlusIgn1.Click
+        TakeShownValues(GroupBox_IgnMap1)
         IgnAnglePoint1Map1.Text = Convert.ToDouble(IgnAnglePoint1Map1.Value) + 0.1
         IgnAnglePoint2Map1.Text = Convert.ToDouble(IgnAnglePoint2Map1.Value) + 0.1
         IgnAnglePoint3Map1.Text = Convert.ToDouble(IgnAnglePoint3Map1.Value) + 0.1
@@ -65,6 +68,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ButtonPlusIgn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonPlusIgn2.Click
+        TakeShownValues(GroupBox_IgnMap2)
         IgnAnglePoint1Map2.Text = Convert.ToDouble(IgnAnglePoint1Map2.Value) + 0.1
         IgnAnglePoint2Map2.Text = Convert.ToDouble(IgnAnglePoint2Map2.Value) + 0.1
         IgnAnglePoint3Map2.Text = Convert.ToDouble(IgnAnglePoint3Map2.Value) + 0.1

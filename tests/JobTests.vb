@@ -85,14 +85,17 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Save_WritesTheFieldsAsTaggedText()
+    Public Sub ReadThenSave_WritesTheFieldsAsTaggedText()
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString() & ".zee")
         Start(Settings())
+        Main.ButtonRead.PerformClick()
         Main.RevLimit.Value = 11000
         Answer(Sub() Main.SaveToolStripMenuItem1.PerformClick(), Main.SaveFileDialog1, file)
         Dim lines As String() = IO.File.ReadAllLines(file)
         Assert.Contains("01: PSR-R01 <device ver>", lines)
         Assert.Contains("06: 11000 <rev limit>", lines)
+        Assert.Contains("10: 50 <kill time>", lines)
+        Assert.Contains("13: 8000 10000 <power jet>", lines)
     End Sub
 
     Private Const Zee As String =
@@ -155,21 +158,17 @@ Public Class JobTests
         Return Main.GroupBox_IgnMap1.Controls.OfType(Of NumericUpDown).Concat(Main.GroupBox_IgnMap2.Controls.OfType(Of NumericUpDown)).Where(Function(box) box.Name.StartsWith("IgnAnglePoint"))
     End Function
 
-    ''' <summary>
-    ''' One click a map on each window: under Mono a NumericUpDown takes only every second value
-    ''' given through its Text.
-    ''' </summary>
     <Fact>
-    Public Sub MapButtons_ShiftAllSixteenAngles()
-        Start(Settings())
+    Public Sub MapButtons_ShiftAllSixteenAnglesAfterARead()
+        Dim file As String = Start(Settings())
+        Main.ButtonRead.PerformClick()
         Main.ButtonPlusIgn1.PerformClick()
-        Main.ButtonPlusIgn2.PerformClick()
-        Assert.Equal(Enumerable.Repeat(18.1D, 32), Angles().Select(Function(box) box.Value))
-        Main.Close()
-        Start(Settings())
-        Main.ButtonMinusIgn1.PerformClick()
+        Main.ButtonPlusIgn1.PerformClick()
         Main.ButtonMinusIgn2.PerformClick()
-        Assert.Equal(Enumerable.Repeat(17.9D, 32), Angles().Select(Function(box) box.Value))
+        Main.ButtonMinusIgn2.PerformClick()
+        Assert.Equal(Enumerable.Repeat("10.2", 16).Concat(Enumerable.Repeat("9.8", 16)), Angles().Select(Function(box) box.Text))
+        Main.ButtonProgram.PerformClick()
+        Assert.Equal(Enumerable.Repeat({"66", "00"}, 16).SelectMany(Function(b) b).Concat(Enumerable.Repeat({"62", "00"}, 16).SelectMany(Function(b) b)), Harness.Memory(file).Skip(7 + 40).Take(64))
     End Sub
 
     <Fact>
