@@ -29,8 +29,11 @@ Partial Public Class Form1
         If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             strFilename = SaveFileDialog1.FileName
             SWmyfile = New StreamWriter(strFilename, False)
-            SWmyfile.Write(avrDataString)
-            SWmyfile.Close()
+            Try
+                SWmyfile.Write(avrDataString)
+            Finally
+                SWmyfile.Close()
+            End Try
             SWmyfile = Nothing
         End If
     End Sub
@@ -58,8 +61,11 @@ Partial Public Class Form1
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             strFilename = OpenFileDialog1.FileName
             SRmyfile = New StreamReader(strFilename)
-            avrDataString = SRmyfile.ReadToEnd
-            SRmyfile.Close()
+            Try
+                avrDataString = SRmyfile.ReadToEnd
+            Finally
+                SRmyfile.Close()
+            End Try
             SRmyfile = Nothing
         End If
         'check right file
